@@ -9,7 +9,7 @@ namespace CustomComments
     /// Comment library
     /// </summary>
     [System.CLSCompliant(true)]
-    public class Comments : IComments
+    public class Comments
     {
         /// <summary>
         /// The library file sits directly in the local application data folder, so it is per user

@@ -76,21 +76,21 @@ Partial Public Class ConnectAPA39
     ''' the callback attributes in the XML returned by GetCustomUI. Renaming one silently
     ''' unhooks its control.
     ''' </summary>
-    Public Sub OnRibbonLoaded(ByVal ribbon As Microsoft.Office.Core.IRibbonUI)
+    Public Sub OnRibbonLoaded(ByVal ribbon As Microsoft.Office.Core.IRibbonUI) Implements CustomComments.IComments.OnRibbonLoaded
         Comments.OnRibbonLoaded(ribbon)
     End Sub
-    Public Function RootMenuGetVisible(ByVal control As Microsoft.Office.Core.IRibbonControl) As Boolean
+    Public Function RootMenuGetVisible(ByVal control As Microsoft.Office.Core.IRibbonControl) As Boolean Implements CustomComments.IComments.RootMenuGetVisible
         Return Comments.RootMenuGetVisible(control)
     End Function
-    Public Function RootMenuGetContent(ByVal control As Microsoft.Office.Core.IRibbonControl) As String
+    Public Function RootMenuGetContent(ByVal control As Microsoft.Office.Core.IRibbonControl) As String Implements CustomComments.IComments.RootMenuGetContent
         Return Comments.RootMenuGetContent(control)
     End Function
 
-    Public Function RootMenuGetLabel(ByVal control As Microsoft.Office.Core.IRibbonControl) As String
+    Public Function RootMenuGetLabel(ByVal control As Microsoft.Office.Core.IRibbonControl) As String Implements CustomComments.IComments.RootMenuGetLabel
         Return Comments.RootMenuGetLabel(control)
     End Function
 
-    Public Function RootMenuGetCommentText(ByVal control As Microsoft.Office.Core.IRibbonControl) As String
+    Public Function RootMenuGetCommentText(ByVal control As Microsoft.Office.Core.IRibbonControl) As String Implements CustomComments.IComments.RootMenuGetCommentText
         Return Comments.RootMenuGetCommentText(control)
     End Function
 
