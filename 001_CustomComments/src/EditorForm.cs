@@ -48,9 +48,9 @@ namespace CustomComments
 
             var editPanel = new Panel { Dock = DockStyle.Fill };
             editPanel.Controls.Add(_commentTextBox);
-            editPanel.Controls.Add(new Label { Text = "Comment text (a label \"-\" makes a separator)", Dock = DockStyle.Top, AutoSize = true });
+            editPanel.Controls.Add(new Label { Text = "Comment text", Dock = DockStyle.Top, AutoSize = true });
             editPanel.Controls.Add(_labelBox);
-            editPanel.Controls.Add(new Label { Text = "Label", Dock = DockStyle.Top, AutoSize = true });
+            editPanel.Controls.Add(new Label { Text = "Label (\"-\" makes a separator)", Dock = DockStyle.Top, AutoSize = true });
 
             var buttons = new FlowLayoutPanel { Dock = DockStyle.Bottom, AutoSize = true };
             buttons.Controls.Add(CreateButton("Add", (sender, e) => AddItem()));
