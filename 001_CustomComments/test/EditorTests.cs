@@ -18,9 +18,9 @@ namespace CustomComments.Tests
             public void InvalidateControl(string ControlID) { Invalidated.Add(ControlID); }
         }
 
-        private class Control : IRibbonControl
+        private class RibbonControl : IRibbonControl
         {
-            public Control(string id) { Id = id; }
+            public RibbonControl(string id) { Id = id; }
             public string Id { get; private set; }
             public object Context { get { return null; } }
             public string Tag { get { return null; } }
@@ -29,9 +29,9 @@ namespace CustomComments.Tests
         // The library file, where Comments reads it.
         private static readonly string LibraryFile = (string)typeof(Comments).GetField("CommentsConfigPath", BindingFlags.NonPublic | BindingFlags.Static).GetValue(null);
 
-        private static IEnumerable<System.Windows.Forms.Control> All(System.Windows.Forms.Control parent)
+        private static IEnumerable<Control> All(Control parent)
         {
-            return parent.Controls.Cast<System.Windows.Forms.Control>().SelectMany(c => new[] { c }.Concat(All(c)));
+            return parent.Controls.Cast<Control>().SelectMany(c => new[] { c }.Concat(All(c)));
         }
 
         /// <summary>Opens the editor through EditComments and works it, once it is shown, through its own controls.</summary>
@@ -51,7 +51,7 @@ namespace CustomComments.Tests
                 work(text => controls.OfType<Button>().Single(b => b.Text == text), textBoxes.Single(t => !t.Multiline), textBoxes.Single(t => t.Multiline));
             };
             timer.Start();
-            comments.EditComments(new Control("EditComments"));
+            comments.EditComments(new RibbonControl("EditComments"));
             Assert.Empty(Application.OpenForms.OfType<EditorForm>());
             return ribbon;
         }
@@ -77,8 +77,8 @@ namespace CustomComments.Tests
             Assert.Equal("Top text", top.CommentText);
             Assert.Equal("Sub text", top.CommentItems.Single().CommentText);
             var comments = new Comments();
-            Assert.Equal("Top", comments.RootMenuGetLabel(new Control("item_0")));
-            Assert.Equal("Sub", comments.RootMenuGetLabel(new Control("_item_0")));
+            Assert.Equal("Top", comments.RootMenuGetLabel(new RibbonControl("item_0")));
+            Assert.Equal("Sub", comments.RootMenuGetLabel(new RibbonControl("_item_0")));
             Assert.Equal(Enumerable.Range(0, 20).SelectMany(i => new[] { "item_" + i, "button_" + i }), ribbon.Invalidated);
         }
 
@@ -97,7 +97,7 @@ namespace CustomComments.Tests
             });
 
             Assert.Equal(before, File.ReadAllText(LibraryFile));
-            Assert.Equal("Kept", new Comments().RootMenuGetLabel(new Control("button_0")));
+            Assert.Equal("Kept", new Comments().RootMenuGetLabel(new RibbonControl("button_0")));
         }
     }
 }

@@ -124,6 +124,12 @@ namespace Word
             return (string)element.Attribute("enabled") != "false" && (bool)(Callback(element, "getEnabled") ?? true);
         }
 
+        /// <summary>" [hidden]" and " [disabled]" where the control's callbacks or attributes say so.</summary>
+        private static string Marks(XElement element)
+        {
+            return (Visible(element) ? "" : " [hidden]") + (Enabled(element) ? "" : " [disabled]");
+        }
+
         /// <summary>The ribbon as it stands now, each visible dynamic menu filled through its getContent callback.</summary>
         private static XElement Ribbon()
         {
@@ -145,8 +151,8 @@ namespace Word
             foreach (var control in element.Elements())
             {
                 var label = (string)control.Attribute("label") ?? (string)Callback(control, "getLabel");
-                Console.WriteLine("{0}{1} {2}{3}{4}{5}", new string(' ', depth * 2), control.Name.LocalName, control.Attribute("id")?.Value,
-                    string.IsNullOrEmpty(label) ? "" : ": " + label, Visible(control) ? "" : " [hidden]", Enabled(control) ? "" : " [disabled]");
+                Console.WriteLine("{0}{1} {2}{3}{4}", new string(' ', depth * 2), control.Name.LocalName, control.Attribute("id")?.Value,
+                    string.IsNullOrEmpty(label) ? "" : ": " + label, Marks(control));
                 Print(control, depth + 1);
             }
         }
@@ -162,9 +168,10 @@ namespace Word
             }
             foreach (var holder in control.AncestorsAndSelf().Where(e => e.Attribute("id") != null))
             {
-                if (!Visible(holder) || !Enabled(holder))
+                var marks = Marks(holder);
+                if (marks.Length > 0)
                 {
-                    Console.WriteLine("{0}: not pressed, {1} is {2}", id, holder.Attribute("id").Value, Visible(holder) ? "disabled" : "hidden");
+                    Console.WriteLine("{0}: not pressed, {1} is{2}", id, holder.Attribute("id").Value, marks);
                     return;
                 }
             }
