@@ -284,7 +284,7 @@ Partial Public Class ConnectAPA39 : Implements Extensibility.IDTExtensibility2, 
         applicationObject.Selection.Comments.Add(applicationObject.Selection.Range)
         ' The example marks here are single quotes on purpose, matching the rule the text states
         ' for a quote within a quote.
-        applicationObject.Selection.TypeText("Double quotation marks are used when something is quoted within a quote. The outer-most quotation is indicated by double quote marks and a quote within the quote is indicated by single quote marks (i.e. ' ') (Chapter 4, 4.08, p. 92).")
+        applicationObject.Selection.TypeText("Single quotation marks are used when something is quoted within a quote. The outer-most quotation is indicated by double quote marks and a quote within the quote is indicated by single quote marks (i.e. ' ') (Chapter 4, 4.08, p. 92).")
     End Sub
 
 #End Region

@@ -364,7 +364,7 @@ Partial Public Class ConnectAPA39
     Public Sub Software(ByVal control As Office.IRibbonControl)
 
         applicationObject.Selection.Comments.Add(applicationObject.Selection.Range)
-        applicationObject.Selection.TypeText("When using a podcast as a source identify the roles in parentheses (e.g., Director or Producer) immediately following the each name in the author element.")
+        applicationObject.Selection.TypeText("When using software as a source identify the form in brackets (e.g., [Computer software]) immediately following the title in the title element of the reference entry.")
 
     End Sub
 
@@ -372,7 +372,7 @@ Partial Public Class ConnectAPA39
 
 
         applicationObject.Selection.Comments.Add(applicationObject.Selection.Range)
-        applicationObject.Selection.TypeText("There should be a period after the date parentheses (Chapter 6, 6.28, p. 185).")
+        applicationObject.Selection.TypeText("When using a mobile app as a source identify the form in brackets (e.g., [Mobile application software]) immediately following the title in the title element of the reference entry.")
 
     End Sub
 

@@ -48,6 +48,12 @@ Public Class AddInTests
 
         CType(Connect(word), IComments).Bold1(New RibbonControl("Bold1"))
         AssertOneComment(word, "Bold.")
+
+        Connect(word).Software(New RibbonControl("Software"))
+        AssertOneComment(word, "When using software as a source identify the form in brackets (e.g., [Computer software]) immediately following the title in the title element of the reference entry.")
+
+        Connect(word).MobileApp(New RibbonControl("MobileApp"))
+        AssertOneComment(word, "When using a mobile app as a source identify the form in brackets (e.g., [Mobile application software]) immediately following the title in the title element of the reference entry.")
     End Sub
 
     <Fact>
