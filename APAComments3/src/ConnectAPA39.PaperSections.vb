@@ -10,7 +10,7 @@ Partial Public Class ConnectAPA39
     'Implements an interface from the project referenced above as "CustomComments"
     'CustomComments contains the basic comment features like clearing and loading comments, spell-checking
     'and overriding the basic Microsoft Word spell check
-    Implements CustomComments.Icomments
+    Implements CustomComments.IComments
 
 #Region " Comment List "
 

@@ -1,7 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports APACustomComments = CustomComments
 Imports Extensibility
 Imports Microsoft.Office.Core
 Imports System.Runtime.InteropServices
@@ -13,7 +12,7 @@ Imports Word = Microsoft.Office.Interop.Word
 Partial Public Class ConnectAPA39
     Implements Extensibility.IDTExtensibility2
     Implements Microsoft.Office.Core.IRibbonExtensibility
-    Implements APACustomComments.IComments
+    Implements CustomComments.IComments
 
     ''' <summary>
     ''' Used for Table Formatting

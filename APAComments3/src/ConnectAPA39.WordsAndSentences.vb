@@ -9,7 +9,7 @@ Partial Public Class ConnectAPA39
     Implements IRibbonExtensibility
     Implements CustomComments.IComments
 
-#Region "Commetns On Selection"
+#Region "Comments On Selection"
     ''' <summary>
     ''' Each handler follows the same two-step order. Comments.Add on the selected range creates the
     ''' comment and moves the Word selection into that comment's text. TypeText then writes into the
